@@ -8,7 +8,7 @@ Public Class frmConfig
             My.Settings.CDKey = txtCDkey.Text
             My.Settings.Channel = txtHomeChannel.Text
             My.Settings.Username = txtUser.Text
-            My.Settings.Password = txtPass.Text
+            My.Settings.Password = ProtectPassword(txtPass.Text)
             ' Settings are written before the session values change, so if Save throws, the
             ' session values stay as they were.
             My.Settings.Save()

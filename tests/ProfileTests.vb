@@ -5,7 +5,7 @@ Public Class ProfileTests
         My.Settings.CDKey = cdKey
         My.Settings.Channel = channel
         My.Settings.Username = user
-        My.Settings.Password = pass
+        My.Settings.Password = ProtectPassword(pass)
         My.Settings.Save()
     End Sub
 
@@ -39,13 +39,14 @@ Public Class ProfileTests
                                    form.txtCDkey.Text = "KEY-2"
                                    form.txtHomeChannel.Text = "Lobby"
                                    form.txtUser.Text = "bob"
-                                   form.txtPass.Text = "pw"
+                                   form.txtPass.Text = "hunter2"
                                    form.cmdDone.PerformClick()
                                End Sub
         Application.Run(form)
         My.Settings.Reload()
-        Assert.Equal("KEY-2|Lobby|bob|pw", String.Join("|", My.Settings.CDKey, My.Settings.Channel, My.Settings.Username, My.Settings.Password))
-        Assert.Equal("KEY-2|Lobby|bob|pw", String.Join("|", myCDKey, HomeChannel, Username, Password))
+        Assert.Equal("KEY-2|Lobby|bob|hunter2", String.Join("|", My.Settings.CDKey, My.Settings.Channel, My.Settings.Username, UnprotectPassword(My.Settings.Password)))
+        Assert.DoesNotContain("hunter2", My.Settings.Password)
+        Assert.Equal("KEY-2|Lobby|bob|hunter2", String.Join("|", myCDKey, HomeChannel, Username, Password))
         Assert.True(form.IsDisposed)
     End Sub
 
@@ -74,7 +75,7 @@ Public Class ProfileTests
         Assert.Equal("MidnightChat Chat", message)
         Assert.True(stillOpen)
         My.Settings.Reload()
-        Assert.Equal("KEY-3|Old|carol|pw3", String.Join("|", My.Settings.CDKey, My.Settings.Channel, My.Settings.Username, My.Settings.Password))
+        Assert.Equal("KEY-3|Old|carol|pw3", String.Join("|", My.Settings.CDKey, My.Settings.Channel, My.Settings.Username, UnprotectPassword(My.Settings.Password)))
         Assert.Equal("carol", Username)
     End Sub
 End Class
